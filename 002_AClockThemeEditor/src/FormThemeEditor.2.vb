@@ -1,0 +1,4 @@
+Partial Public Class FormThemeEditor
+    Inherits System.Windows.Forms.Form
+
+End Class
