@@ -6,6 +6,17 @@ Partial Public Class FormThemeEditor
     ''' </summary>
     Private WithEvents MySkin As ACLock.Theme
 
+    ''' <summary>
+    ''' The designer's values are written into MySkin while InitializeComponent runs, so the
+    ''' theme exists before it; MySkin_Change receives Change only once every control exists.
+    ''' </summary>
+    Public Sub New()
+        MySkin = New ACLock.Theme
+        RemoveHandler MySkin.Change, AddressOf MySkin_Change
+        InitializeComponent()
+        AddHandler MySkin.Change, AddressOf MySkin_Change
+    End Sub
+
     Private Sub FormSkinEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FS.LineAlignment = StringAlignment.Center
     End Sub

@@ -22,7 +22,7 @@ Partial Public Class FormThemeEditor
                 ' the origin to the preview centre, and the image is drawn at minus half its size
                 ' so that it sits centred there.
                 g.TranslateTransform(MySkinPreview.Width / 2, MySkinPreview.Height / 2)
-                g.DrawImage(MySkin.Base, MySkin.Base.Width / -2, MySkin.Base.Height / -2, MySkin.Base.Width, MySkin.Base.Height)
+                g.DrawImage(MySkin.Base, CSng(MySkin.Base.Width / -2), CSng(MySkin.Base.Height / -2), MySkin.Base.Width, MySkin.Base.Height)
             End If
             If chkBaseVisibleGrid.Checked Then
                 ' The base layer left the origin at the centre, and the guide coordinates are
@@ -30,10 +30,10 @@ Partial Public Class FormThemeEditor
                 g.ResetTransform()
                 ' The guides mark the base image's edges. Example: a preview 300 px high and a
                 ' base 200 px high put the top line at 50 and the bottom line at 250.
-                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), 0, ((MySkinPreview.Height - MySkin.Base.Height) / 2), MySkinPreview.Width, ((MySkinPreview.Height - MySkin.Base.Height) / 2))
-                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), 0, ((MySkinPreview.Height - MySkin.Base.Height) / 2 + MySkin.Base.Height), MySkinPreview.Width, ((MySkinPreview.Height - MySkin.Base.Height) / 2 + MySkin.Base.Height))
-                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), (MySkinPreview.Width - MySkin.Base.Width) / 2, 0, (MySkinPreview.Width - MySkin.Base.Width) / 2, MySkinPreview.Height)
-                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), (MySkinPreview.Width - MySkin.Base.Width) / 2 + MySkin.Base.Width, 0, (MySkinPreview.Width - MySkin.Base.Width) / 2 + MySkin.Base.Width, MySkinPreview.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), 0, CSng((MySkinPreview.Height - MySkin.Base.Height) / 2), MySkinPreview.Width, CSng((MySkinPreview.Height - MySkin.Base.Height) / 2))
+                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), 0, CSng((MySkinPreview.Height - MySkin.Base.Height) / 2 + MySkin.Base.Height), MySkinPreview.Width, CSng((MySkinPreview.Height - MySkin.Base.Height) / 2 + MySkin.Base.Height))
+                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), CSng((MySkinPreview.Width - MySkin.Base.Width) / 2), 0, CSng((MySkinPreview.Width - MySkin.Base.Width) / 2), MySkinPreview.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 150, 0, 0)), CSng((MySkinPreview.Width - MySkin.Base.Width) / 2 + MySkin.Base.Width), 0, CSng((MySkinPreview.Width - MySkin.Base.Width) / 2 + MySkin.Base.Width), MySkinPreview.Height)
             End If
         End If
         ' Draw User custom text
@@ -112,14 +112,14 @@ Partial Public Class FormThemeEditor
                     ' The image's bottom edge sits at -OffsetZ and it is centred horizontally.
                     ' With OffsetZ 0 the bottom-centre of the picture is on the pivot, so hand
                     ' images must be drawn pointing up.
-                    g.DrawImage(MySkin.Hour.Image, MySkin.Hour.Image.Width / -2, -MySkin.Hour.Image.Height - MySkin.Hour.OffsetZ, MySkin.Hour.Image.Width, MySkin.Hour.Image.Height)
+                    g.DrawImage(MySkin.Hour.Image, CSng(MySkin.Hour.Image.Width / -2), -MySkin.Hour.Image.Height - MySkin.Hour.OffsetZ, MySkin.Hour.Image.Width, MySkin.Hour.Image.Height)
                 End If
             End If
             If chkHourVisibleGrid.Checked Then
                 g.ResetTransform()
                 ' Grid 
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), MySkinPreview.Width / 2 + MySkin.Hour.OffsetX, 0, MySkinPreview.Width / 2 + MySkin.Hour.OffsetX, Me.Height)
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, MySkinPreview.Height / 2 - MySkin.Hour.OffsetY, Me.Width, MySkinPreview.Height / 2 - MySkin.Hour.OffsetY)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), CSng(MySkinPreview.Width / 2 + MySkin.Hour.OffsetX), 0, CSng(MySkinPreview.Width / 2 + MySkin.Hour.OffsetX), Me.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, CSng(MySkinPreview.Height / 2 - MySkin.Hour.OffsetY), Me.Width, CSng(MySkinPreview.Height / 2 - MySkin.Hour.OffsetY))
             End If
         End If
         ' Draw Minute
@@ -133,14 +133,14 @@ Partial Public Class FormThemeEditor
                         g.DrawLine(New Pen(MySkin.Minute.Color, MySkin.Minute.Width), 0, -MySkin.Minute.OffsetZ, 0, -MySkin.Minute.Lenght - MySkin.Minute.OffsetZ)
                     End If
                 Else
-                    g.DrawImage(MySkin.Minute.Image, MySkin.Minute.Image.Width / -2, -MySkin.Minute.Image.Height - MySkin.Minute.OffsetZ, MySkin.Minute.Image.Width, MySkin.Minute.Image.Height)
+                    g.DrawImage(MySkin.Minute.Image, CSng(MySkin.Minute.Image.Width / -2), -MySkin.Minute.Image.Height - MySkin.Minute.OffsetZ, MySkin.Minute.Image.Width, MySkin.Minute.Image.Height)
                 End If
             End If
             If chkMinuteVisibleGrid.Checked Then
                 g.ResetTransform()
                 ' Grid 
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), MySkinPreview.Width / 2 + MySkin.Minute.OffsetX, 0, MySkinPreview.Width / 2 + MySkin.Minute.OffsetX, Me.Height)
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, MySkinPreview.Height / 2 - MySkin.Minute.OffsetY, Me.Width, MySkinPreview.Height / 2 - MySkin.Minute.OffsetY)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), CSng(MySkinPreview.Width / 2 + MySkin.Minute.OffsetX), 0, CSng(MySkinPreview.Width / 2 + MySkin.Minute.OffsetX), Me.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, CSng(MySkinPreview.Height / 2 - MySkin.Minute.OffsetY), Me.Width, CSng(MySkinPreview.Height / 2 - MySkin.Minute.OffsetY))
             End If
         End If
         ' Draw Second
@@ -154,14 +154,14 @@ Partial Public Class FormThemeEditor
                         g.DrawLine(New Pen(MySkin.Second.Color, MySkin.Second.Width), 0, -MySkin.Second.OffsetZ, 0, -MySkin.Second.Lenght - MySkin.Second.OffsetZ)
                     End If
                 Else
-                    g.DrawImage(MySkin.Second.Image, MySkin.Second.Image.Width / -2, -MySkin.Second.Image.Height - MySkin.Second.OffsetZ, MySkin.Second.Image.Width, MySkin.Second.Image.Height)
+                    g.DrawImage(MySkin.Second.Image, CSng(MySkin.Second.Image.Width / -2), -MySkin.Second.Image.Height - MySkin.Second.OffsetZ, MySkin.Second.Image.Width, MySkin.Second.Image.Height)
                 End If
             End If
             If chkSecondVisibleGrid.Checked Then
                 g.ResetTransform()
                 ' Grid 
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), MySkinPreview.Width / 2 + MySkin.Second.OffsetX, 0, MySkinPreview.Width / 2 + MySkin.Second.OffsetX, Me.Height)
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, MySkinPreview.Height / 2 - MySkin.Second.OffsetY, Me.Width, MySkinPreview.Height / 2 - MySkin.Second.OffsetY)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), CSng(MySkinPreview.Width / 2 + MySkin.Second.OffsetX), 0, CSng(MySkinPreview.Width / 2 + MySkin.Second.OffsetX), Me.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 120)), 0, CSng(MySkinPreview.Height / 2 - MySkin.Second.OffsetY), Me.Width, CSng(MySkinPreview.Height / 2 - MySkin.Second.OffsetY))
             End If
         End If
         ' Draw Hat
@@ -171,13 +171,13 @@ Partial Public Class FormThemeEditor
                 ' The hat is centred on its own offset point rather than on the hand pivots.
                 ' Because it is drawn last, it covers the hands.
                 g.TranslateTransform(MySkinPreview.Width / 2 + MySkin.HatOffsetX, MySkinPreview.Height / 2 - MySkin.HatOffsetY)
-                g.DrawImage(MySkin.Hat, MySkin.Hat.Width / -2, MySkin.Hat.Height / -2, MySkin.Hat.Width, MySkin.Hat.Height)
+                g.DrawImage(MySkin.Hat, CSng(MySkin.Hat.Width / -2), CSng(MySkin.Hat.Height / -2), MySkin.Hat.Width, MySkin.Hat.Height)
             End If
             If chkHatVisibleGrid.Checked Then
                 g.ResetTransform()
                 ' Grid 
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 100)), MySkinPreview.Width / 2 + MySkin.HatOffsetX, 0, MySkinPreview.Width / 2 + MySkin.HatOffsetX, Me.Height)
-                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 100)), 0, MySkinPreview.Height / 2 - MySkin.HatOffsetY, Me.Width, MySkinPreview.Height / 2 - MySkin.HatOffsetY)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 100)), CSng(MySkinPreview.Width / 2 + MySkin.HatOffsetX), 0, CSng(MySkinPreview.Width / 2 + MySkin.HatOffsetX), Me.Height)
+                g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 100)), 0, CSng(MySkinPreview.Height / 2 - MySkin.HatOffsetY), Me.Width, CSng(MySkinPreview.Height / 2 - MySkin.HatOffsetY))
             End If
         End If
         ' The Graphics belongs to the paint event, so it is not disposed here; this line only

@@ -92,6 +92,6 @@ Partial Public Class FormThemeEditor
     ''' StringFormat is a GDI+ object that implements IDisposable, and being Private it is reachable
     ''' only from this class, so this class is the only place that can dispose it.
     ''' </summary>
-    Private FS As StringFormat
+    Private FS As New StringFormat(StringFormatFlags.NoWrap)
 
 End Class

@@ -208,6 +208,17 @@ Public Class FormClock
     Private _TopPos As Win32API.Point = Nothing
     Private _Blend As Win32API.BLENDFUNCTION = Nothing
 
+    ''' <summary>
+    ''' Выводим кадр на форму
+    ''' </summary>
+    Private Sub SetImage(ByVal Frame As Bitmap, ByVal Opacity As Byte)
+        Me.ClientSize = Frame.Size
+        Dim OldImage As Image = Me.BackgroundImage
+        Me.BackgroundImage = New Bitmap(Frame)
+        If OldImage IsNot Nothing Then OldImage.Dispose()
+        MyBase.Opacity = Opacity / 255
+    End Sub
+
     Private Sub ForceUpdate()
         IsForceUpdate = True
         UpdateClock_Tick()
