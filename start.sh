@@ -5,7 +5,8 @@
 #   HKCU\Software\Microsoft\Windows\CurrentVersion\Run that every Windows profile has.
 # - With no sound card, Mono's SoundPlayer spins forever: an ALSA null device takes the tick.
 # - stubs/User32.c stands in for user32's GetWindowLongA/SetWindowLongA.
-# - The code builds paths with backslashes: MONO_IOMAP=all lets them stand.
+# - The code builds paths with backslashes: MONO_IOMAP=all lets them stand; a program started
+#   by such a path (the clock's Shell of the theme editor) finds its assemblies by MONO_PATH.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 mkdir -p ~/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/run
@@ -14,4 +15,5 @@ mkdir -p "$here/bin"
 [ "$here/bin/libUser32.so" -nt "$here/stubs/User32.c" ] || gcc -shared -fPIC -o "$here/bin/libUser32.so" "$here/stubs/User32.c"
 export LD_LIBRARY_PATH="$here/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export MONO_IOMAP=all
+export MONO_PATH="$(cd "$(dirname "$1")" && pwd)${MONO_PATH:+:$MONO_PATH}"
 exec mono "$@"

@@ -271,11 +271,11 @@ Public Class FormClock
             If MySkin.UseHour Then
                 .ResetTransform()
                 .TranslateTransform(ClockBitmap.Width / 2 + MySkin.Hour.OffsetX, ClockBitmap.Height / 2 - MySkin.Hour.OffsetY)
-                .RotateTransform(Now.Hour * 30.0F + Now.Minute * 0.5F + 0.1F)
+                .RotateTransform(Now.Hour * 30.0F + If(MySkin.HourDependsOnMinute, Now.Minute * 0.5F, 0.0F) + 0.1F)
 
                 If MySkin.Hour.Image Is Nothing Or MySetting.SimpleArrows Then
                     ' рисуем линию
-                    .DrawLine(New Pen(MySkin.Hour.Color, MySkin.Hour.Width), 0, -MySkin.Hour.OffsetZ, 0, -MySkin.Hour.Lenght - MySkin.Hour.OffsetZ)
+                    If Not MySkin.Hour.SimpleDisabled Then .DrawLine(New Pen(MySkin.Hour.Color, MySkin.Hour.Width), 0, -MySkin.Hour.OffsetZ, 0, -MySkin.Hour.Lenght - MySkin.Hour.OffsetZ)
                 Else
                     .DrawImage(MySkin.Hour.Image, CSng(MySkin.Hour.Image.Width / -2), -MySkin.Hour.Image.Height - MySkin.Hour.OffsetZ, CSng(MySkin.Hour.Image.Width), CSng(MySkin.Hour.Image.Height))
                 End If
@@ -290,7 +290,7 @@ Public Class FormClock
 
                 If MySkin.Minute.Image Is Nothing Or MySetting.SimpleArrows Then
                     ' рисуем линию
-                    .DrawLine(New Pen(MySkin.Minute.Color, MySkin.Minute.Width), 0, -MySkin.Minute.OffsetZ, 0, -MySkin.Minute.Lenght - MySkin.Minute.OffsetZ)
+                    If Not MySkin.Minute.SimpleDisabled Then .DrawLine(New Pen(MySkin.Minute.Color, MySkin.Minute.Width), 0, -MySkin.Minute.OffsetZ, 0, -MySkin.Minute.Lenght - MySkin.Minute.OffsetZ)
                 Else
                     .DrawImage(MySkin.Minute.Image, CSng(MySkin.Minute.Image.Width / -2), -MySkin.Minute.Image.Height - MySkin.Minute.OffsetZ, CSng(MySkin.Minute.Image.Width), CSng(MySkin.Minute.Image.Height))
                 End If
@@ -305,7 +305,7 @@ Public Class FormClock
 
                 If MySkin.Second.Image Is Nothing Or MySetting.SimpleArrows Then
                     ' рисуем линию
-                    .DrawLine(New Pen(MySkin.Second.Color, MySkin.Second.Width), 0, -MySkin.Second.OffsetZ, 0, -MySkin.Second.Lenght - MySkin.Second.OffsetZ)
+                    If Not MySkin.Second.SimpleDisabled Then .DrawLine(New Pen(MySkin.Second.Color, MySkin.Second.Width), 0, -MySkin.Second.OffsetZ, 0, -MySkin.Second.Lenght - MySkin.Second.OffsetZ)
                 Else
                     .DrawImage(MySkin.Second.Image, CSng(MySkin.Second.Image.Width / -2), -MySkin.Second.Image.Height - MySkin.Second.OffsetZ, CSng(MySkin.Second.Image.Width), CSng(MySkin.Second.Image.Height))
                 End If
