@@ -521,6 +521,49 @@ Partial Public Class FormThemeEditor
         End If
     End Sub
 
+    Private Sub btnImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImgLoad.Click
+        LoadArrowImage(MySkin.Hour)
+    End Sub
+
+    Private Sub btnMinuteImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinuteImgLoad.Click
+        LoadArrowImage(MySkin.Minute)
+    End Sub
+
+    ''' <summary>
+    ''' The hour and minute hands load their images as btnSecondImgLoad_Click does.
+    ''' </summary>
+    Private Sub LoadArrowImage(ByVal Arrow As ACLock.Theme.Arrow)
+        If DialogOpenImage.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Try
+                Dim bmp As Bitmap = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
+                If bmp.Width < 1 Or bmp.Width > 250 Or bmp.Height < 1 Or bmp.Height > 250 Then
+                    MsgBox("Изображение имеет неверные размеры", MsgBoxStyle.Exclamation, "Открыть изображение")
+                Else
+                    Arrow.Image = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
+                End If
+                bmp = Nothing
+            Catch ex As Exception
+                MsgBox("Файл не является изображением", MsgBoxStyle.Exclamation, "Открыть изображение")
+            End Try
+        End If
+    End Sub
+
+    Private Sub btnHourImgClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHourImgClear.Click
+        MySkin.Hour.Image = Nothing
+    End Sub
+
+    Private Sub btnMinuteImgClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinuteImgClear.Click
+        MySkin.Minute.Image = Nothing
+    End Sub
+
+    Private Sub chkHourImgHide_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHourImgHide.CheckedChanged
+        MySkinPreview.Refresh()
+    End Sub
+
+    Private Sub chkMinuteImgHide_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMinuteImgHide.CheckedChanged
+        MySkinPreview.Refresh()
+    End Sub
+
     Private Sub btnSecondImgClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSecondImgClear.Click
         ' Once the image is cleared, the second hand falls back to the plain line unless
         ' SimpleDisabled is set.

@@ -97,3 +97,27 @@ Public MustInherit Class ClockTestBase
         Return n
     End Function
 End Class
+
+''' <summary>
+''' Answers the editor's modal windows (file dialogs, message boxes) as a user would: each one
+''' that opens is accepted with its default button, and the messages are kept.
+''' </summary>
+Public Class ModalAnswers
+    Public ReadOnly Texts As New List(Of String)
+    Private WithEvents Watch As New Timer With {.Interval = 50, .Enabled = True}
+
+    Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible Then
+                ' Mono's message box paints its message itself and keeps it in msgbox_text.
+                Dim Message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                If Message IsNot Nothing Then Texts.Add(f.Text & ": " & CStr(Message.GetValue(f)))
+                If f.AcceptButton IsNot Nothing Then CType(f.AcceptButton, Button).PerformClick() Else f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub [Stop]()
+        Watch.Stop()
+    End Sub
+End Class
