@@ -506,19 +506,7 @@ Partial Public Class FormThemeEditor
     End Sub
 
     Private Sub btnSecondImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSecondImgLoad.Click
-        If DialogOpenImage.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Try
-                Dim bmp As Bitmap = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
-                If bmp.Width < 1 Or bmp.Width > 250 Or bmp.Height < 1 Or bmp.Height > 250 Then
-                    MsgBox("Изображение имеет неверные размеры", MsgBoxStyle.Exclamation, "Открыть изображение")
-                Else
-                    MySkin.Second.Image = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
-                End If
-                bmp = Nothing
-            Catch ex As Exception
-                MsgBox("Файл не является изображением", MsgBoxStyle.Exclamation, "Открыть изображение")
-            End Try
-        End If
+        LoadArrowImage(MySkin.Second)
     End Sub
 
     Private Sub btnImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImgLoad.Click
@@ -530,7 +518,7 @@ Partial Public Class FormThemeEditor
     End Sub
 
     ''' <summary>
-    ''' The hour and minute hands load their images as btnSecondImgLoad_Click does.
+    ''' Loads a hand's image; any size from 1 to 250 px on each side is accepted.
     ''' </summary>
     Private Sub LoadArrowImage(ByVal Arrow As ACLock.Theme.Arrow)
         If DialogOpenImage.ShowDialog() = Windows.Forms.DialogResult.OK Then
