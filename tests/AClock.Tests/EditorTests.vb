@@ -78,14 +78,7 @@ Public Class EditorTests
     End Function
 
     Private Shared Function CountRed(ByVal bmp As Bitmap) As Integer
-        Dim n As Integer = 0
-        For x As Integer = 0 To bmp.Width - 1 Step 2
-            For y As Integer = 0 To bmp.Height - 1 Step 2
-                Dim c As Color = bmp.GetPixel(x, y)
-                If c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80 Then n += 1
-            Next
-        Next
-        Return n
+        Return CountPixels(bmp, Function(c) c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80)
     End Function
 
     Private Shared Function SameImage(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean

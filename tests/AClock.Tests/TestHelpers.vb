@@ -88,15 +88,22 @@ Public MustInherit Class ClockTestBase
     End Function
 
     Protected Shared Function CountDark(ByVal Frame As Image) As Integer
+        Return CountPixels(Frame, Function(c) c.GetBrightness() < 0.5)
+    End Function
+End Class
+
+Public Module Pixels
+    ''' <summary>How many pixels of every other row and column match.</summary>
+    Public Function CountPixels(ByVal Frame As Image, ByVal Matches As Func(Of Color, Boolean)) As Integer
         Dim n As Integer = 0
         For x As Integer = 0 To Frame.Width - 1 Step 2
             For y As Integer = 0 To Frame.Height - 1 Step 2
-                If IsDark(Frame, x, y) Then n += 1
+                If Matches(CType(Frame, Bitmap).GetPixel(x, y)) Then n += 1
             Next
         Next
         Return n
     End Function
-End Class
+End Module
 
 ''' <summary>
 ''' Answers the editor's modal windows (file dialogs, message boxes) as a user would: each one
