@@ -245,8 +245,9 @@ Imports System.Drawing
     ''' <summary>
     ''' This is the only notification for the whole skin. It always carries the theme as sender,
     ''' even when an arrow or text raised it, so listeners cannot tell which part changed.
+    ''' Its listeners are not saved with the theme.
     ''' </summary>
-    Public Event Change(ByVal sender As Object, ByVal e As System.EventArgs)
+    <NonSerialized()> Public Event Change(ByVal sender As Object, ByVal e As System.EventArgs)
 
 
     ''' <summary>

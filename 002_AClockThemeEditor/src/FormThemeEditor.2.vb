@@ -31,7 +31,7 @@ Partial Public Class FormThemeEditor
         If DialogOpenSkin.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 Using ds As New DeflateStream(New FileStream(DialogOpenSkin.FileName, FileMode.Open, FileAccess.Read), CompressionMode.Decompress)
-                    MySkin = CType(New BinaryFormatter().Deserialize(ds), ACLock.Theme)
+                    MySkin = CType(New BinaryFormatter With {.Binder = New ACLock.ThemeBinder}.Deserialize(ds), ACLock.Theme)
                 End Using
                 ShowSkin()
             Catch ex As Exception
@@ -40,20 +40,11 @@ Partial Public Class FormThemeEditor
         End If
     End Sub
 
-    ''' <summary>
-    ''' The theme's Change event holds this form's handler, and the form is not serializable, so
-    ''' the handler is kept out of what is written and attached again afterwards.
-    ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If DialogSkinSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            RemoveHandler MySkin.Change, AddressOf MySkin_Change
-            Try
-                Using ds As New DeflateStream(New FileStream(DialogSkinSave.FileName, FileMode.Create), CompressionMode.Compress)
-                    Call New BinaryFormatter().Serialize(ds, MySkin)
-                End Using
-            Finally
-                AddHandler MySkin.Change, AddressOf MySkin_Change
-            End Try
+            Using ds As New DeflateStream(New FileStream(DialogSkinSave.FileName, FileMode.Create), CompressionMode.Compress)
+                Call New BinaryFormatter().Serialize(ds, MySkin)
+            End Using
         End If
     End Sub
 

@@ -200,6 +200,7 @@ Partial Public Class FormThemeEditor
                     ' used for the size check.
                     MySkin.Base = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
                 End If
+                bmp.Dispose()
                 bmp = Nothing
             Catch ex As Exception
                 MsgBox("Файл не является изображением", MsgBoxStyle.Exclamation, "Открыть изображение")
@@ -234,6 +235,7 @@ Partial Public Class FormThemeEditor
                 Else
                     MySkin.Hat = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
                 End If
+                bmp.Dispose()
                 bmp = Nothing
             Catch ex As Exception
                 MsgBox("Файл не является изображением", MsgBoxStyle.Exclamation, "Открыть изображение")
@@ -529,6 +531,7 @@ Partial Public Class FormThemeEditor
                 Else
                     Arrow.Image = System.Drawing.Image.FromFile(DialogOpenImage.FileName)
                 End If
+                bmp.Dispose()
                 bmp = Nothing
             Catch ex As Exception
                 MsgBox("Файл не является изображением", MsgBoxStyle.Exclamation, "Открыть изображение")

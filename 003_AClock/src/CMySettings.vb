@@ -11,6 +11,12 @@ Public Class CMySettings
     Public Event Change(ByVal sender As Object, ByVal e As EventArgs)
 
     ''' <summary>
+    ''' True while Settings.xml is read: the object that the reader makes keeps the defaults and
+    ''' does not read the file again.
+    ''' </summary>
+    Private Shared Reading As Boolean
+
+    ''' <summary>
     ''' Loads every field either from Settings.xml beside the executable or from defaults, never a
     ''' mix. Any read or parse error is swallowed and leads to defaults.
     ''' </summary>
@@ -19,17 +25,20 @@ Public Class CMySettings
         Dim xml As XmlSerializer = New XmlSerializer(GetType(CMySettings))
         Dim p As String = Utils.GetPath(Reflection.Assembly.GetExecutingAssembly.Location)
 
-        If Directory.Exists(p) Then
+        If Directory.Exists(p) AndAlso Not Reading Then
             ' No separator is added here, so the returned folder path has to end with one.
             p += "Settings.xml"
 
             If File.Exists(p) Then
                 Try
+                    Reading = True
                     Using f As FileStream = File.OpenRead(p)
                         value = xml.Deserialize(f)
                     End Using
                 Catch ex As Exception
                     'Do nothing
+                Finally
+                    Reading = False
                 End Try
             End If
         End If
@@ -62,7 +71,7 @@ Public Class CMySettings
             _Opacity = &HFF
             _TransparentOnMouse = False
             _OnTop = False
-            _Theme = CStr(CType([Enum].GetValues(GetType(EStyle)).GetValue(0), EStyle))
+            _Theme = CType([Enum].GetValues(GetType(EStyle)).GetValue(0), EStyle).ToString
             _Look = True
             _Tick = True
             _SimpleArrows = False

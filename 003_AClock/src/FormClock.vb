@@ -105,7 +105,7 @@ Public Class FormClock
             ms.Flush()
             ms.Position = 0L
 
-            Dim Bf As New BinaryFormatter
+            Dim Bf As New BinaryFormatter With {.Binder = New ThemeBinder}
             'Запрещаем обновлять часы
             UpdateClock.Stop()
             MySkin = CType(Bf.Deserialize(ms), Theme)
@@ -362,6 +362,7 @@ Public Class FormClock
         'проверяем на автозапуск
         Dim Reg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         mnuAutoRun.Checked = (CStr(Reg.GetValue("AClock_StartUp", "")).Trim.ToUpper = Path.GetFullPath(Application.ExecutablePath).Trim.ToUpper)
+        Reg.Close()
         Reg = Nothing
 
         'проверка на наличие редактора тем
@@ -445,6 +446,7 @@ Public Class FormClock
         Else
             Reg.SetValue("AClock_StartUp", Path.GetFullPath(Application.ExecutablePath), RegistryValueKind.String)
         End If
+        Reg.Close()
         Reg = Nothing
     End Sub
 

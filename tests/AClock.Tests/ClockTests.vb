@@ -66,6 +66,11 @@ Public Class ClockTests
         Assert.Same(Current, Clock.MySkin)
         Assert.Equal("DEFAULT", Clock.MySetting.Theme)
         Assert.True(Clock.UpdateClock.Enabled)
+
+        NotATheme.WriteTo(Path.Combine(Folder, "Themes", "Other.sclk"))
+        Clock.LoadTheme("Other.sclk")
+        Assert.False(NotATheme.Made)
+        Assert.Same(Current, Clock.MySkin)
     End Sub
 
     <Fact>
@@ -316,7 +321,23 @@ Public Class ClockTests
         Assert.Equal(CByte(255), Clock.MySetting.Opacity)
         Assert.True(Clock.MySetting.Look)
         Assert.True(Clock.MySetting.Tick)
+        Assert.Equal("DEFAULT", Clock.MySetting.Theme)
         Clock.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SettingsXmlBesideTheProgramGivesItsValues()
+        Dim Xml As String = Path.Combine(Path.GetDirectoryName(GetType(AClock.CMySettings).Assembly.Location), "Settings.xml")
+        Using f As FileStream = File.Create(Xml)
+            Call New XmlSerializer(GetType(AClock.CMySettings)).Serialize(f, New AClock.CMySettings With {.Opacity = 64, .UserText = "Xml"})
+        End Using
+        Try
+            Dim Read As New AClock.CMySettings
+            Assert.Equal(CByte(64), Read.Opacity)
+            Assert.Equal("Xml", Read.UserText)
+        Finally
+            File.Delete(Xml)
+        End Try
     End Sub
 
     <Theory>

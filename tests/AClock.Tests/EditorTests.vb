@@ -172,6 +172,9 @@ Public Class EditorTests
         Editor.tbSecondLenght.Value = 60
         File.WriteAllText(Path.Combine(Files, "bad.sclk"), "not a theme")
         Assert.Contains("не является", LoadTheme(Path.Combine(Files, "bad.sclk")))
+        NotATheme.WriteTo(Path.Combine(Files, "other.sclk"))
+        Assert.Contains("не является", LoadTheme(Path.Combine(Files, "other.sclk")))
+        Assert.False(NotATheme.Made)
         Assert.Equal("Оставить", Editor.txtAuthorName.Text)
         Assert.Equal(60, Saved().Second.Lenght)
     End Sub

@@ -92,6 +92,25 @@ Public MustInherit Class ClockTestBase
     End Function
 End Class
 
+''' <summary>A serializable object that is not a theme; it notes when a reader makes it.</summary>
+<Serializable()>
+Public Class NotATheme
+    Public Shared Made As Boolean
+
+    <Runtime.Serialization.OnDeserialized()>
+    Private Sub Deserialized(ByVal Context As Runtime.Serialization.StreamingContext)
+        Made = True
+    End Sub
+
+    ''' <summary>Writes one as a theme file is written: BinaryFormatter inside a DeflateStream.</summary>
+    Public Shared Sub WriteTo(ByVal FileName As String)
+        Made = False
+        Using ds As New DeflateStream(File.Create(FileName), CompressionMode.Compress)
+            Call New BinaryFormatter().Serialize(ds, New NotATheme)
+        End Using
+    End Sub
+End Class
+
 Public Module Pixels
     ''' <summary>How many pixels of every other row and column match.</summary>
     Public Function CountPixels(ByVal Frame As Image, ByVal Matches As Func(Of Color, Boolean)) As Integer
@@ -112,10 +131,18 @@ End Module
 Public Class ModalAnswers
     Public ReadOnly Texts As New List(Of String)
     Private WithEvents Watch As New Timer With {.Interval = 50, .Enabled = True}
+    Private ReadOnly Seen As New List(Of Form)
 
+    ''' <summary>
+    ''' A window is answered from the tick after the one that first sees it: a tick can come
+    ''' while ShowDialog is still showing it, before its modal loop runs.
+    ''' </summary>
     Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        Seen.RemoveAll(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.Visible Then
+            If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                Seen.Add(f)
+            ElseIf f.Modal AndAlso f.Visible Then
                 ' Mono's message box paints its message itself and keeps it in msgbox_text.
                 Dim Message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                 If Message IsNot Nothing Then Texts.Add(f.Text & ": " & CStr(Message.GetValue(f)))

@@ -49,6 +49,7 @@ Module Win32API
     ''' <summary>
     ''' Устанавливаем графику объекта
     ''' </summary>
+    ''' <param name="hwnd">Описатель окна</param>
     ''' <param name="hdcDest">Контекст устройства для контролируемой таблицы</param>
     ''' <param name="pptDst">Указатель позиции на элемент цели</param>
     ''' <param name="psize">Указатель размера на элемент цели</param>
@@ -57,18 +58,18 @@ Module Win32API
     ''' <param name="crKey">ключ для функции предназначен для обеспечения смещения фона</param>
     ''' <param name="pblend">элемент для описания структуры BLENDFUNCTION при использовании для определения прозрачности вывода</param>
     ''' <param name="dwFlags">цвет фона</param>
-    Public Declare Function UpdateLayeredWindow Lib "user32" (ByVal hdcDest As IntPtr, ByVal pptDst As Point, ByVal psize As Size, ByVal hdcSrc As IntPtr, ByVal pptSrc As Point, ByVal crKey As Integer, ByVal pblend As BLENDFUNCTION, ByVal dwFlags As Integer) As Boolean
+    Public Declare Function UpdateLayeredWindow Lib "user32" (ByVal hwnd As IntPtr, ByVal hdcDest As IntPtr, ByRef pptDst As Point, ByRef psize As Size, ByVal hdcSrc As IntPtr, ByRef pptSrc As Point, ByVal crKey As Integer, ByRef pblend As BLENDFUNCTION, ByVal dwFlags As Integer) As Boolean
 
     <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Ansi)> _
     Public Structure Point
-        Public x As IntPtr
-        Public y As IntPtr
+        Public x As Integer
+        Public y As Integer
     End Structure
 
     <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Ansi)> _
     Public Structure Size
-        Public cx As IntPtr
-        Public cy As IntPtr
+        Public cx As Integer
+        Public cy As Integer
     End Structure
 
     <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Ansi)> _
