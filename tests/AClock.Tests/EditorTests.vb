@@ -36,7 +36,7 @@ Public Class EditorTests
         Editor.DialogSkinSave.FileName = If(FileName, Path.Combine(Files, "saved.sclk"))
         Answer(AddressOf Editor.BtnSave.PerformClick)
         Using ds As New DeflateStream(File.OpenRead(Editor.DialogSkinSave.FileName), CompressionMode.Decompress)
-            Return CType(New BinaryFormatter().Deserialize(ds), Theme)
+            Return CType(New BinaryFormatter With {.Binder = New ThemeBinder}.Deserialize(ds), Theme)
         End Using
     End Function
 
