@@ -13,7 +13,7 @@ Partial Class FormThemeEditor
         Me.chkLayerHourDependsOnMinute = New System.Windows.Forms.CheckBox
         Me.chkLayerSecondSimpleDisabled = New System.Windows.Forms.CheckBox
         Me.chkLayerMinuteSimpleDisabled = New System.Windows.Forms.CheckBox
-        Me.chkLayerHourSimpleDesabled = New System.Windows.Forms.CheckBox
+        Me.chkLayerHourSimpleDisabled = New System.Windows.Forms.CheckBox
         Me.chkLayerHat = New System.Windows.Forms.CheckBox
         Me.chkLayerSecond = New System.Windows.Forms.CheckBox
         Me.chkLayerMinute = New System.Windows.Forms.CheckBox
@@ -94,7 +94,7 @@ Partial Class FormThemeEditor
         Me.chkDateVisibleLayer = New System.Windows.Forms.CheckBox
         Me.PageArrowHour = New System.Windows.Forms.TabPage
         Me.tcHourLineImage = New System.Windows.Forms.TabControl
-        Me.tbHourLine = New System.Windows.Forms.TabPage
+        Me.tpHourLine = New System.Windows.Forms.TabPage
         Me.lblHourWidthValue = New System.Windows.Forms.Label
         Me.pbHourColorValue = New System.Windows.Forms.PictureBox
         Me.tbHourWidth = New System.Windows.Forms.TrackBar
@@ -106,14 +106,14 @@ Partial Class FormThemeEditor
         Me.lblHourWidth = New System.Windows.Forms.Label
         Me.lblHourOpacityValue = New System.Windows.Forms.Label
         Me.lblHourLenght = New System.Windows.Forms.Label
-        Me.tbHourImage = New System.Windows.Forms.TabPage
+        Me.tpHourImage = New System.Windows.Forms.TabPage
         Me.chkHourImgHide = New System.Windows.Forms.CheckBox
         Me.lblHourImgHeightValue = New System.Windows.Forms.Label
         Me.lblHourImgWidthValue = New System.Windows.Forms.Label
         Me.lblHourImgHeight = New System.Windows.Forms.Label
         Me.lblHourImgWidth = New System.Windows.Forms.Label
         Me.btnHourImgClear = New System.Windows.Forms.Button
-        Me.btnImgLoad = New System.Windows.Forms.Button
+        Me.btnHourImgLoad = New System.Windows.Forms.Button
         Me.lblHourImgLoadedValue = New System.Windows.Forms.Label
         Me.lblHourImgLoaded = New System.Windows.Forms.Label
         Me.gbHourOffset = New System.Windows.Forms.GroupBox
@@ -186,7 +186,7 @@ Partial Class FormThemeEditor
         Me.tbSecondOffsetY = New System.Windows.Forms.TrackBar
         Me.lblSecondOffsetX = New System.Windows.Forms.Label
         Me.tbSecondOffsetX = New System.Windows.Forms.TrackBar
-        Me.есSecondLineImage = New System.Windows.Forms.TabControl
+        Me.tcSecondLineImage = New System.Windows.Forms.TabControl
         Me.tpSecondLine = New System.Windows.Forms.TabPage
         Me.lblSecondWidthValue = New System.Windows.Forms.Label
         Me.lblSecondColor = New System.Windows.Forms.Label
@@ -295,12 +295,12 @@ Partial Class FormThemeEditor
         Me.gbDateLayer.SuspendLayout()
         Me.PageArrowHour.SuspendLayout()
         Me.tcHourLineImage.SuspendLayout()
-        Me.tbHourLine.SuspendLayout()
+        Me.tpHourLine.SuspendLayout()
         CType(Me.pbHourColorValue, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbHourWidth, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbHourLenght, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbHourOpacity, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.tbHourImage.SuspendLayout()
+        Me.tpHourImage.SuspendLayout()
         Me.gbHourOffset.SuspendLayout()
         CType(Me.tbHourRotate, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbHourOffsetZ, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -327,7 +327,7 @@ Partial Class FormThemeEditor
         CType(Me.tbSecondOffsetZ, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbSecondOffsetY, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbSecondOffsetX, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.есSecondLineImage.SuspendLayout()
+        Me.tcSecondLineImage.SuspendLayout()
         Me.tpSecondLine.SuspendLayout()
         CType(Me.tbSecondWidth, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbSecondOpacity, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -372,7 +372,7 @@ Partial Class FormThemeEditor
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerHourDependsOnMinute)
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerSecondSimpleDisabled)
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerMinuteSimpleDisabled)
-        Me.PageAvailableLayers.Controls.Add(Me.chkLayerHourSimpleDesabled)
+        Me.PageAvailableLayers.Controls.Add(Me.chkLayerHourSimpleDisabled)
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerHat)
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerSecond)
         Me.PageAvailableLayers.Controls.Add(Me.chkLayerMinute)
@@ -431,15 +431,15 @@ Partial Class FormThemeEditor
         Me.chkLayerMinuteSimpleDisabled.Text = "Отключить простую"
         Me.chkLayerMinuteSimpleDisabled.UseVisualStyleBackColor = True
         '
-        'chkLayerHourSimpleDesabled
+        'chkLayerHourSimpleDisabled
         '
-        Me.chkLayerHourSimpleDesabled.AutoSize = True
-        Me.chkLayerHourSimpleDesabled.Location = New System.Drawing.Point(128, 134)
-        Me.chkLayerHourSimpleDesabled.Name = "chkLayerHourSimpleDesabled"
-        Me.chkLayerHourSimpleDesabled.Size = New System.Drawing.Size(126, 17)
-        Me.chkLayerHourSimpleDesabled.TabIndex = 8
-        Me.chkLayerHourSimpleDesabled.Text = "Отключить простую"
-        Me.chkLayerHourSimpleDesabled.UseVisualStyleBackColor = True
+        Me.chkLayerHourSimpleDisabled.AutoSize = True
+        Me.chkLayerHourSimpleDisabled.Location = New System.Drawing.Point(128, 134)
+        Me.chkLayerHourSimpleDisabled.Name = "chkLayerHourSimpleDisabled"
+        Me.chkLayerHourSimpleDisabled.Size = New System.Drawing.Size(126, 17)
+        Me.chkLayerHourSimpleDisabled.TabIndex = 8
+        Me.chkLayerHourSimpleDisabled.Text = "Отключить простую"
+        Me.chkLayerHourSimpleDisabled.UseVisualStyleBackColor = True
         '
         'chkLayerHat
         '
@@ -1331,34 +1331,34 @@ Partial Class FormThemeEditor
         '
         'tcHourLineImage
         '
-        Me.tcHourLineImage.Controls.Add(Me.tbHourLine)
-        Me.tcHourLineImage.Controls.Add(Me.tbHourImage)
+        Me.tcHourLineImage.Controls.Add(Me.tpHourLine)
+        Me.tcHourLineImage.Controls.Add(Me.tpHourImage)
         Me.tcHourLineImage.Location = New System.Drawing.Point(6, 57)
         Me.tcHourLineImage.Name = "tcHourLineImage"
         Me.tcHourLineImage.SelectedIndex = 0
         Me.tcHourLineImage.Size = New System.Drawing.Size(245, 100)
         Me.tcHourLineImage.TabIndex = 8
         '
-        'tbHourLine
+        'tpHourLine
         '
-        Me.tbHourLine.Controls.Add(Me.lblHourWidthValue)
-        Me.tbHourLine.Controls.Add(Me.pbHourColorValue)
-        Me.tbHourLine.Controls.Add(Me.tbHourWidth)
-        Me.tbHourLine.Controls.Add(Me.lblHourColor)
-        Me.tbHourLine.Controls.Add(Me.lblHourLenghtValue)
-        Me.tbHourLine.Controls.Add(Me.lblHourOpacity)
-        Me.tbHourLine.Controls.Add(Me.tbHourLenght)
-        Me.tbHourLine.Controls.Add(Me.tbHourOpacity)
-        Me.tbHourLine.Controls.Add(Me.lblHourWidth)
-        Me.tbHourLine.Controls.Add(Me.lblHourOpacityValue)
-        Me.tbHourLine.Controls.Add(Me.lblHourLenght)
-        Me.tbHourLine.Location = New System.Drawing.Point(4, 22)
-        Me.tbHourLine.Name = "tbHourLine"
-        Me.tbHourLine.Padding = New System.Windows.Forms.Padding(3)
-        Me.tbHourLine.Size = New System.Drawing.Size(237, 74)
-        Me.tbHourLine.TabIndex = 0
-        Me.tbHourLine.Text = "Линия"
-        Me.tbHourLine.UseVisualStyleBackColor = True
+        Me.tpHourLine.Controls.Add(Me.lblHourWidthValue)
+        Me.tpHourLine.Controls.Add(Me.pbHourColorValue)
+        Me.tpHourLine.Controls.Add(Me.tbHourWidth)
+        Me.tpHourLine.Controls.Add(Me.lblHourColor)
+        Me.tpHourLine.Controls.Add(Me.lblHourLenghtValue)
+        Me.tpHourLine.Controls.Add(Me.lblHourOpacity)
+        Me.tpHourLine.Controls.Add(Me.tbHourLenght)
+        Me.tpHourLine.Controls.Add(Me.tbHourOpacity)
+        Me.tpHourLine.Controls.Add(Me.lblHourWidth)
+        Me.tpHourLine.Controls.Add(Me.lblHourOpacityValue)
+        Me.tpHourLine.Controls.Add(Me.lblHourLenght)
+        Me.tpHourLine.Location = New System.Drawing.Point(4, 22)
+        Me.tpHourLine.Name = "tpHourLine"
+        Me.tpHourLine.Padding = New System.Windows.Forms.Padding(3)
+        Me.tpHourLine.Size = New System.Drawing.Size(237, 74)
+        Me.tpHourLine.TabIndex = 0
+        Me.tpHourLine.Text = "Линия"
+        Me.tpHourLine.UseVisualStyleBackColor = True
         '
         'lblHourWidthValue
         '
@@ -1476,24 +1476,24 @@ Partial Class FormThemeEditor
         Me.lblHourLenght.TabIndex = 12
         Me.lblHourLenght.Text = "Длина:"
         '
-        'tbHourImage
+        'tpHourImage
         '
-        Me.tbHourImage.Controls.Add(Me.chkHourImgHide)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgHeightValue)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgWidthValue)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgHeight)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgWidth)
-        Me.tbHourImage.Controls.Add(Me.btnHourImgClear)
-        Me.tbHourImage.Controls.Add(Me.btnImgLoad)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgLoadedValue)
-        Me.tbHourImage.Controls.Add(Me.lblHourImgLoaded)
-        Me.tbHourImage.Location = New System.Drawing.Point(4, 22)
-        Me.tbHourImage.Name = "tbHourImage"
-        Me.tbHourImage.Padding = New System.Windows.Forms.Padding(3)
-        Me.tbHourImage.Size = New System.Drawing.Size(237, 74)
-        Me.tbHourImage.TabIndex = 1
-        Me.tbHourImage.Text = "Картинка"
-        Me.tbHourImage.UseVisualStyleBackColor = True
+        Me.tpHourImage.Controls.Add(Me.chkHourImgHide)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgHeightValue)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgWidthValue)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgHeight)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgWidth)
+        Me.tpHourImage.Controls.Add(Me.btnHourImgClear)
+        Me.tpHourImage.Controls.Add(Me.btnHourImgLoad)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgLoadedValue)
+        Me.tpHourImage.Controls.Add(Me.lblHourImgLoaded)
+        Me.tpHourImage.Location = New System.Drawing.Point(4, 22)
+        Me.tpHourImage.Name = "tpHourImage"
+        Me.tpHourImage.Padding = New System.Windows.Forms.Padding(3)
+        Me.tpHourImage.Size = New System.Drawing.Size(237, 74)
+        Me.tpHourImage.TabIndex = 1
+        Me.tpHourImage.Text = "Картинка"
+        Me.tpHourImage.UseVisualStyleBackColor = True
         '
         'chkHourImgHide
         '
@@ -1554,14 +1554,14 @@ Partial Class FormThemeEditor
         Me.btnHourImgClear.Text = "Очистить"
         Me.btnHourImgClear.UseVisualStyleBackColor = True
         '
-        'btnImgLoad
+        'btnHourImgLoad
         '
-        Me.btnImgLoad.Location = New System.Drawing.Point(156, 45)
-        Me.btnImgLoad.Name = "btnImgLoad"
-        Me.btnImgLoad.Size = New System.Drawing.Size(75, 23)
-        Me.btnImgLoad.TabIndex = 9
-        Me.btnImgLoad.Text = "Загрузить"
-        Me.btnImgLoad.UseVisualStyleBackColor = True
+        Me.btnHourImgLoad.Location = New System.Drawing.Point(156, 45)
+        Me.btnHourImgLoad.Name = "btnHourImgLoad"
+        Me.btnHourImgLoad.Size = New System.Drawing.Size(75, 23)
+        Me.btnHourImgLoad.TabIndex = 9
+        Me.btnHourImgLoad.Text = "Загрузить"
+        Me.btnHourImgLoad.UseVisualStyleBackColor = True
         '
         'lblHourImgLoadedValue
         '
@@ -2233,7 +2233,7 @@ Partial Class FormThemeEditor
         'PageArrowSecond
         '
         Me.PageArrowSecond.Controls.Add(Me.gbSecondOffset)
-        Me.PageArrowSecond.Controls.Add(Me.есSecondLineImage)
+        Me.PageArrowSecond.Controls.Add(Me.tcSecondLineImage)
         Me.PageArrowSecond.Controls.Add(Me.gbSecondLayer)
         Me.PageArrowSecond.Location = New System.Drawing.Point(4, 22)
         Me.PageArrowSecond.Name = "PageArrowSecond"
@@ -2398,15 +2398,15 @@ Partial Class FormThemeEditor
         Me.tbSecondOffsetX.TickFrequency = 10
         Me.tbSecondOffsetX.TickStyle = System.Windows.Forms.TickStyle.None
         '
-        'есSecondLineImage
+        'tcSecondLineImage
         '
-        Me.есSecondLineImage.Controls.Add(Me.tpSecondLine)
-        Me.есSecondLineImage.Controls.Add(Me.tpSecondImage)
-        Me.есSecondLineImage.Location = New System.Drawing.Point(6, 57)
-        Me.есSecondLineImage.Name = "есSecondLineImage"
-        Me.есSecondLineImage.SelectedIndex = 0
-        Me.есSecondLineImage.Size = New System.Drawing.Size(245, 100)
-        Me.есSecondLineImage.TabIndex = 6
+        Me.tcSecondLineImage.Controls.Add(Me.tpSecondLine)
+        Me.tcSecondLineImage.Controls.Add(Me.tpSecondImage)
+        Me.tcSecondLineImage.Location = New System.Drawing.Point(6, 57)
+        Me.tcSecondLineImage.Name = "tcSecondLineImage"
+        Me.tcSecondLineImage.SelectedIndex = 0
+        Me.tcSecondLineImage.Size = New System.Drawing.Size(245, 100)
+        Me.tcSecondLineImage.TabIndex = 6
         '
         'tpSecondLine
         '
@@ -3305,14 +3305,14 @@ Partial Class FormThemeEditor
         Me.gbDateLayer.PerformLayout()
         Me.PageArrowHour.ResumeLayout(False)
         Me.tcHourLineImage.ResumeLayout(False)
-        Me.tbHourLine.ResumeLayout(False)
-        Me.tbHourLine.PerformLayout()
+        Me.tpHourLine.ResumeLayout(False)
+        Me.tpHourLine.PerformLayout()
         CType(Me.pbHourColorValue, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbHourWidth, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbHourLenght, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbHourOpacity, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.tbHourImage.ResumeLayout(False)
-        Me.tbHourImage.PerformLayout()
+        Me.tpHourImage.ResumeLayout(False)
+        Me.tpHourImage.PerformLayout()
         Me.gbHourOffset.ResumeLayout(False)
         Me.gbHourOffset.PerformLayout()
         CType(Me.tbHourRotate, System.ComponentModel.ISupportInitialize).EndInit()
@@ -3346,7 +3346,7 @@ Partial Class FormThemeEditor
         CType(Me.tbSecondOffsetZ, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbSecondOffsetY, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbSecondOffsetX, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.есSecondLineImage.ResumeLayout(False)
+        Me.tcSecondLineImage.ResumeLayout(False)
         Me.tpSecondLine.ResumeLayout(False)
         Me.tpSecondLine.PerformLayout()
         CType(Me.tbSecondWidth, System.ComponentModel.ISupportInitialize).EndInit()

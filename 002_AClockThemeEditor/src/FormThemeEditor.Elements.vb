@@ -406,7 +406,7 @@ Partial Public Class FormThemeEditor
         MySkin.Text.Height = tbTextHeight.Value
     End Sub
 
-    Private Sub tbTextWidh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTextWidth.ValueChanged
+    Private Sub tbTextWidth_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTextWidth.ValueChanged
         MySkin.Text.Width = tbTextWidth.Value
     End Sub
 
@@ -511,7 +511,7 @@ Partial Public Class FormThemeEditor
         LoadArrowImage(MySkin.Second)
     End Sub
 
-    Private Sub btnImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImgLoad.Click
+    Private Sub btnHourImgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHourImgLoad.Click
         LoadArrowImage(MySkin.Hour)
     End Sub
 

@@ -84,8 +84,8 @@ Partial Public Class FormThemeEditor
     ''' While a hand's layer is off, MySkin_Change forces its box checked; that forced state is
     ''' not written back to the theme.
     ''' </summary>
-    Private Sub chkLayerHourSimpleDesabled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLayerHourSimpleDesabled.CheckedChanged
-        If MySkin.UseHour Then MySkin.Hour.SimpleDisabled = chkLayerHourSimpleDesabled.Checked
+    Private Sub chkLayerHourSimpleDisabled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLayerHourSimpleDisabled.CheckedChanged
+        If MySkin.UseHour Then MySkin.Hour.SimpleDisabled = chkLayerHourSimpleDisabled.Checked
     End Sub
 
     Private Sub chkLayerMinuteSimpleDisabled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLayerMinuteSimpleDisabled.CheckedChanged

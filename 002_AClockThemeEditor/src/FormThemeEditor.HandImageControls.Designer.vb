@@ -21,7 +21,7 @@ Partial Class FormThemeEditor
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents TrackBar10 As System.Windows.Forms.TrackBar
     Friend WithEvents DialogSelectFont As System.Windows.Forms.FontDialog
-    Friend WithEvents есSecondLineImage As System.Windows.Forms.TabControl
+    Friend WithEvents tcSecondLineImage As System.Windows.Forms.TabControl
     Friend WithEvents tpSecondLine As System.Windows.Forms.TabPage
     Friend WithEvents tpSecondImage As System.Windows.Forms.TabPage
     Friend WithEvents lblSecondImgLoadedValue As System.Windows.Forms.Label
@@ -46,15 +46,15 @@ Partial Class FormThemeEditor
     Friend WithEvents lblMinuteImgLoadedValue As System.Windows.Forms.Label
     Friend WithEvents lblMinuteImgLoaded As System.Windows.Forms.Label
     Friend WithEvents tcHourLineImage As System.Windows.Forms.TabControl
-    Friend WithEvents tbHourLine As System.Windows.Forms.TabPage
-    Friend WithEvents tbHourImage As System.Windows.Forms.TabPage
+    Friend WithEvents tpHourLine As System.Windows.Forms.TabPage
+    Friend WithEvents tpHourImage As System.Windows.Forms.TabPage
     Friend WithEvents chkHourImgHide As System.Windows.Forms.CheckBox
     Friend WithEvents lblHourImgHeightValue As System.Windows.Forms.Label
     Friend WithEvents lblHourImgWidthValue As System.Windows.Forms.Label
     Friend WithEvents lblHourImgHeight As System.Windows.Forms.Label
     Friend WithEvents lblHourImgWidth As System.Windows.Forms.Label
     Friend WithEvents btnHourImgClear As System.Windows.Forms.Button
-    Friend WithEvents btnImgLoad As System.Windows.Forms.Button
+    Friend WithEvents btnHourImgLoad As System.Windows.Forms.Button
     Friend WithEvents lblHourImgLoadedValue As System.Windows.Forms.Label
     Friend WithEvents lblHourImgLoaded As System.Windows.Forms.Label
     Friend WithEvents DialogSkinSave As System.Windows.Forms.SaveFileDialog

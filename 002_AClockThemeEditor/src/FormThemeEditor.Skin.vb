@@ -17,7 +17,7 @@ Partial Public Class FormThemeEditor
         AddHandler MySkin.Change, AddressOf MySkin_Change
     End Sub
 
-    Private Sub FormSkinEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormThemeEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FS.LineAlignment = StringAlignment.Center
     End Sub
 
@@ -241,13 +241,13 @@ Partial Public Class FormThemeEditor
         'Layers Extension
         chkLayerSecondSimpleDisabled.Checked = MySkin.Second.SimpleDisabled
         chkLayerMinuteSimpleDisabled.Checked = MySkin.Minute.SimpleDisabled
-        chkLayerHourSimpleDesabled.Checked = MySkin.Hour.SimpleDisabled
+        chkLayerHourSimpleDisabled.Checked = MySkin.Hour.SimpleDisabled
 
         ' This must run after the theme value is copied into the checkbox. When the hour layer is
         ' off, the box is forced checked and locked, overriding the copied value. Only the
         ' checkbox changes here, not MySkin.Hour.SimpleDisabled.
-        If MySkin.UseHour = False Then chkLayerHourSimpleDesabled.Checked = True
-        chkLayerHourSimpleDesabled.Enabled = MySkin.UseHour
+        If MySkin.UseHour = False Then chkLayerHourSimpleDisabled.Checked = True
+        chkLayerHourSimpleDisabled.Enabled = MySkin.UseHour
 
         If MySkin.UseMinute = False Then chkLayerMinuteSimpleDisabled.Checked = True
         chkLayerMinuteSimpleDisabled.Enabled = MySkin.UseMinute
@@ -258,7 +258,7 @@ Partial Public Class FormThemeEditor
 
         ' This reads the theme's SimpleDisabled flags, not the checkbox states forced above, so a
         ' switched-off hand can still leave its line page enabled.
-        tbHourLine.Enabled = Not MySkin.Hour.SimpleDisabled
+        tpHourLine.Enabled = Not MySkin.Hour.SimpleDisabled
         tpMinuteLine.Enabled = Not MySkin.Minute.SimpleDisabled
         tpSecondLine.Enabled = Not MySkin.Second.SimpleDisabled
 

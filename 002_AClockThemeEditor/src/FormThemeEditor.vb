@@ -85,7 +85,7 @@ Partial Public Class FormThemeEditor
     Friend WithEvents chkLayerHourDependsOnMinute As System.Windows.Forms.CheckBox
     Friend WithEvents chkLayerSecondSimpleDisabled As System.Windows.Forms.CheckBox
     Friend WithEvents chkLayerMinuteSimpleDisabled As System.Windows.Forms.CheckBox
-    Friend WithEvents chkLayerHourSimpleDesabled As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLayerHourSimpleDisabled As System.Windows.Forms.CheckBox
     Friend WithEvents lblLayerMore As System.Windows.Forms.Label
 
     ''' <summary>

@@ -104,7 +104,7 @@ Public Class EditorTests
         Editor.tbMinuteWidth.Value = 6
         Editor.tbSecondLenght.Value = 70
         Editor.tbSecondOpacity.Value = 120
-        LoadImage(Editor.btnImgLoad, MakeImage(8, 60))
+        LoadImage(Editor.btnHourImgLoad, MakeImage(8, 60))
         Editor.chkLayerDate.Checked = False
         Editor.chkLayerHourDependsOnMinute.Checked = False
         Editor.chkLayerMinuteSimpleDisabled.Checked = True
@@ -226,9 +226,9 @@ Public Class EditorTests
 
     <Fact>
     Public Sub HourAndMinuteImagesLoadClearAndHide()
-        Assert.Contains("неверные размеры", LoadImage(Editor.btnImgLoad, MakeImage(251, 10)))
+        Assert.Contains("неверные размеры", LoadImage(Editor.btnHourImgLoad, MakeImage(251, 10)))
         Assert.Equal(0, CountRed(Preview()))
-        LoadImage(Editor.btnImgLoad, MakeImage(8, 60))
+        LoadImage(Editor.btnHourImgLoad, MakeImage(8, 60))
         Assert.Equal("60px", Editor.lblHourImgHeightValue.Text)
         Assert.True(CountRed(Preview()) > 0)
         Editor.chkHourImgHide.Checked = True
@@ -322,15 +322,15 @@ Public Class EditorTests
     Public Sub ForcedSimpleDisabledBoxOfAnOffLayerLeavesTheTheme()
         Editor.chkLayerHour.Checked = False
         Assert.False(Editor.PageArrowHour.Enabled)
-        Assert.True(Editor.chkLayerHourSimpleDesabled.Checked)
-        Assert.False(Editor.chkLayerHourSimpleDesabled.Enabled)
+        Assert.True(Editor.chkLayerHourSimpleDisabled.Checked)
+        Assert.False(Editor.chkLayerHourSimpleDisabled.Enabled)
         Dim Skin As Theme = Saved()
         Assert.False(Skin.UseHour)
         Assert.False(Skin.Hour.SimpleDisabled)
 
         Editor.chkLayerHour.Checked = True
-        Assert.False(Editor.chkLayerHourSimpleDesabled.Checked)
-        Assert.True(Editor.tbHourLine.Enabled)
+        Assert.False(Editor.chkLayerHourSimpleDisabled.Checked)
+        Assert.True(Editor.tpHourLine.Enabled)
     End Sub
 
     <Fact>
