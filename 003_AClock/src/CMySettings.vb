@@ -49,9 +49,7 @@ Public Class CMySettings
                 _Location = .Location
                 _Theme = .Theme
                 _Opacity = .Opacity
-                ' The XML element name follows the public property TransparentForMouse, not this
-                ' field's name.
-                _TransparentOnMouse = .TransparentForMouse
+                _TransparentForMouse = .TransparentForMouse
                 _OnTop = .OnTop
                 _Look = .Look
                 _Tick = .Tick
@@ -67,9 +65,8 @@ Public Class CMySettings
                 _Location = New Point(CInt(.Width * 0.9 - 22), 22)
             End With
 
-            ' 255 is the largest Byte value.
-            _Opacity = &HFF
-            _TransparentOnMouse = False
+            _Opacity = Byte.MaxValue
+            _TransparentForMouse = False
             _OnTop = False
             _Theme = CType([Enum].GetValues(GetType(EStyle)).GetValue(0), EStyle).ToString
             _Look = True
@@ -173,16 +170,16 @@ Public Class CMySettings
     Private _Opacity As Byte
     Public Property TransparentForMouse() As Boolean
         Get
-            Return _TransparentOnMouse
+            Return _TransparentForMouse
         End Get
         Set(ByVal val As Boolean)
-            If _TransparentOnMouse <> val Then
-                _TransparentOnMouse = val
+            If _TransparentForMouse <> val Then
+                _TransparentForMouse = val
                 RaiseEvent Change(Me, EventArgs.Empty)
             End If
         End Set
     End Property
-    Private _TransparentOnMouse As Boolean
+    Private _TransparentForMouse As Boolean
     Public Property OnTop() As Boolean
         Get
             Return _OnTop

@@ -45,7 +45,7 @@ Public Class FormClock
     ''' </summary>
     Private TickPlayer As New System.Media.SoundPlayer(My.Resources.Tick)
 
-#Region "ЗаЗагрузка темы по умолчанию"
+#Region "Загрузка темы по умолчанию"
     Public Sub LoadDefaultTheme()
         'Задаём тему по умолчанию
         'прогреваем тему
@@ -204,7 +204,7 @@ Public Class FormClock
     Private _BitmapHandle As IntPtr = IntPtr.Zero
     Private _OldBitmapHandle As IntPtr = IntPtr.Zero
     Private _Size As Win32API.Size = Nothing
-    Private _PoinSource As Win32API.Point = Nothing
+    Private _PointSource As Win32API.Point = Nothing
     Private _TopPos As Win32API.Point = Nothing
     Private _Blend As Win32API.BLENDFUNCTION = Nothing
 
@@ -277,7 +277,7 @@ Public Class FormClock
                     ' рисуем линию
                     If Not MySkin.Hour.SimpleDisabled Then .DrawLine(New Pen(MySkin.Hour.Color, MySkin.Hour.Width), 0, -MySkin.Hour.OffsetZ, 0, -MySkin.Hour.Lenght - MySkin.Hour.OffsetZ)
                 Else
-                    .DrawImage(MySkin.Hour.Image, CSng(MySkin.Hour.Image.Width / -2), -MySkin.Hour.Image.Height - MySkin.Hour.OffsetZ, CSng(MySkin.Hour.Image.Width), CSng(MySkin.Hour.Image.Height))
+                    .DrawImage(MySkin.Hour.Image, CSng(MySkin.Hour.Image.Width / -2), -MySkin.Hour.Image.Height - MySkin.Hour.OffsetZ, MySkin.Hour.Image.Width, MySkin.Hour.Image.Height)
                 End If
             End If
 #End Region
@@ -292,7 +292,7 @@ Public Class FormClock
                     ' рисуем линию
                     If Not MySkin.Minute.SimpleDisabled Then .DrawLine(New Pen(MySkin.Minute.Color, MySkin.Minute.Width), 0, -MySkin.Minute.OffsetZ, 0, -MySkin.Minute.Lenght - MySkin.Minute.OffsetZ)
                 Else
-                    .DrawImage(MySkin.Minute.Image, CSng(MySkin.Minute.Image.Width / -2), -MySkin.Minute.Image.Height - MySkin.Minute.OffsetZ, CSng(MySkin.Minute.Image.Width), CSng(MySkin.Minute.Image.Height))
+                    .DrawImage(MySkin.Minute.Image, CSng(MySkin.Minute.Image.Width / -2), -MySkin.Minute.Image.Height - MySkin.Minute.OffsetZ, MySkin.Minute.Image.Width, MySkin.Minute.Image.Height)
                 End If
             End If
 #End Region
@@ -307,7 +307,7 @@ Public Class FormClock
                     ' рисуем линию
                     If Not MySkin.Second.SimpleDisabled Then .DrawLine(New Pen(MySkin.Second.Color, MySkin.Second.Width), 0, -MySkin.Second.OffsetZ, 0, -MySkin.Second.Lenght - MySkin.Second.OffsetZ)
                 Else
-                    .DrawImage(MySkin.Second.Image, CSng(MySkin.Second.Image.Width / -2), -MySkin.Second.Image.Height - MySkin.Second.OffsetZ, CSng(MySkin.Second.Image.Width), CSng(MySkin.Second.Image.Height))
+                    .DrawImage(MySkin.Second.Image, CSng(MySkin.Second.Image.Width / -2), -MySkin.Second.Image.Height - MySkin.Second.OffsetZ, MySkin.Second.Image.Width, MySkin.Second.Image.Height)
                 End If
             End If
 #End Region
@@ -316,7 +316,7 @@ Public Class FormClock
             If MySkin.UseHat AndAlso MySkin.Hat IsNot Nothing Then
                 .ResetTransform()
                 .TranslateTransform(ClockBitmap.Width / 2 + MySkin.HatOffsetX, ClockBitmap.Height / 2 - MySkin.HatOffsetY)
-                .DrawImage(MySkin.Hat, CSng(MySkin.Hat.Width / -2), CSng(MySkin.Hat.Height / -2), CSng(MySkin.Hat.Width), CSng(MySkin.Hat.Height))
+                .DrawImage(MySkin.Hat, CSng(MySkin.Hat.Width / -2), CSng(MySkin.Hat.Height / -2), MySkin.Hat.Width, MySkin.Hat.Height)
             End If
 #End Region
 

@@ -33,7 +33,7 @@ Module Win32API
     ''' <remarks>Стиль меняем с помощью констант WS_EX_</remarks>
     Public Declare Function SetWindowLong Lib "User32" Alias "SetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As Integer) As Integer
 
-#Region "БАКАЙ"
+#Region "Прозрачность окна"
     Public Const WS_EX_TRANSPARENT As Integer = &H20
     Public Const WS_EX_LAYERED As Integer = &H80000
     Public Const WS_EX_TOPMOST As Integer = &H8
