@@ -1,7 +1,7 @@
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
 Imports System.Drawing.Text
-Imports AClock.Theme
+Imports ACLock.Theme
 
 Partial Public Class FormThemeEditor
     Inherits System.Windows.Forms.Form
@@ -180,9 +180,6 @@ Partial Public Class FormThemeEditor
                 g.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 100)), 0, CSng(MySkinPreview.Height / 2 - MySkin.HatOffsetY), Me.Width, CSng(MySkinPreview.Height / 2 - MySkin.HatOffsetY))
             End If
         End If
-        ' The Graphics belongs to the paint event, so it is not disposed here; this line only
-        ' drops the local reference.
-        g = Nothing
     End Sub
 
     Private Sub btnBaseLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBaseLoad.Click
