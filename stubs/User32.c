@@ -1,5 +1,5 @@
 /* Stand-in for Windows' user32.dll, which Mono doesn't have: only GetWindowLongA and
-   SetWindowLongA, declared in 003_AClock/src/Systems/Win32API.vb and called by FormClock's
+   SetWindowLongA, declared in AClock/src/Systems/Win32API.vb and called by FormClock's
    AddStyle/RemoveStyle. It keeps each window's value per index, so that what SetWindowLongA
    stores GetWindowLongA returns; it changes no real window. start.sh builds it as
    bin/libUser32.so and puts it on LD_LIBRARY_PATH. */
